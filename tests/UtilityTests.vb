@@ -1,0 +1,16 @@
+Imports PriviZo.SDK.Utility
+Imports Xunit
+
+Public Class UtilityTests
+
+    <Fact>
+    Sub EnumsKeepTheirNumbers()
+        Dim all = enmCallType.Get Or enmCallType.Let Or enmCallType.Set Or enmCallType.Method
+        Assert.Equal(15, CInt(all))
+        Assert.Equal(enmCallType.Set, (enmCallType.Get Or enmCallType.Set) And enmCallType.Set)
+        Assert.Equal(0, CInt((enmCallType.Get Or enmCallType.Set) And enmCallType.Let))
+        Assert.Equal(3, CInt(WindowStyle.Maximized))
+        Assert.Equal(enmFileType.File, New enmFileType())
+    End Sub
+
+End Class
