@@ -15,4 +15,19 @@ Public Module Folder
     Public ReadOnly DllsFolder As String
     Public ReadOnly ConfigIniFile As String
 
+    ''' <summary>
+    ''' Data and Dlls stand beside the program, PcSuite under the user's and the temp folder.
+    ''' </summary>
+    Sub New()
+        AppFolder = AppDomain.CurrentDomain.BaseDirectory
+        DataFolder = Path.Combine(AppFolder, "Data")
+        BackupFolder = Path.Combine(DataFolder, "Backup")
+        ConfigIniFile = Path.Combine(DataFolder, "Config.ini")
+        DllsFolder = Path.Combine(AppFolder, "Dlls")
+        UpdaterApp = Path.Combine(AppFolder, "Updater.exe")
+        PcSuiteFolder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "PcSuite")
+        TempFolder = Path.Combine(Path.GetTempPath(), "PcSuite")
+        NewUpdaterApp = Path.Combine(TempFolder, "Updater.exe")
+    End Sub
+
 End Module

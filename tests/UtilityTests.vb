@@ -13,4 +13,12 @@ Public Class UtilityTests
         Assert.Equal(enmFileType.File, New enmFileType())
     End Sub
 
+    <Fact>
+    Sub FolderPathsStandUnderTheProgram()
+        Assert.Equal(AppDomain.CurrentDomain.BaseDirectory, Folder.AppFolder)
+        Assert.StartsWith(Folder.DataFolder, Folder.BackupFolder)
+        Assert.StartsWith(Folder.AppFolder, Folder.UpdaterApp)
+        Assert.EndsWith(".ini", Folder.ConfigIniFile)
+    End Sub
+
 End Class
